@@ -1,0 +1,100 @@
+Public Class Form1
+	Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+		Dim ver As Integer
+		If Init() Then
+			Label13.Text = "初始化成功！"
+			ver = GetVer()
+			' Low 16 bits print as the major number and high 16 bits as the minor: 131073
+			' (0x00020001) shows "1.2".
+			Label14.Text = "版本:" & (ver And 65535).ToString() & "." & CInt(ver >> 16).ToString()
+		Else
+			Label13.Text = "初始化失败！"
+		End If
+		' Matches id3v1 being checked by default in the designer.
+		id3 = 1
+	End Sub
+	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open.Click
+		Dim op As New OpenFileDialog
+		With op
+			.Filter = "音频文件|*.mp3;*.wma;*.wav;*.ape;*.tta;*.tak;*.wv;*.flac;*.m4a;*.ac3;*.ogg;*.mpc;*.ofr|所以文件|*.*"
+			.FilterIndex = 1
+			.Title = "打开文件"
+			.Multiselect = True
+		End With
+		Dim 变量() As String
+		Dim m As TagInfo, j As Integer
+		If op.ShowDialog = Windows.Forms.DialogResult.OK Then
+			变量 = op.FileNames
+			ListView1.Items.Clear()
+			' Row j of ListView1 and 文件名数组(j) name the same file; ListView1_Click relies on this.
+			ReDim 文件名数组(变量.Length - 1)
+			For j = 0 To 变量.Length - 1
+				文件名数组(j) = 变量(j)
+				Item = New ListViewItem
+				Read_Tag(变量(j), id3, m)
+				Item.Text = m.标题  '标题
+				Item.SubItems.Add(m.艺术家)  '艺术家
+				Item.SubItems.Add(m.专辑)  '专辑
+				Item.SubItems.Add(m.年代)  '年代
+				Item.SubItems.Add(m.音轨)  '音轨
+				Item.SubItems.Add(m.时间)  '时间
+				Item.SubItems.Add(m.流派)  '流派
+				Item.SubItems.Add(m.表演)  '表演
+				Item.SubItems.Add(m.歌词)  '歌词
+				Item.SubItems.Add(m.版权)  '版权
+				Item.SubItems.Add(m.备注)  '备注
+				ListView1.Items.Add(Item)
+			Next
+		End If
+	End Sub
+	Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.Click
+		' MultiSelect is off, so item 0 is the only selected row.
+		Dim mySelectedIndex As Integer = ListView1.SelectedItems(0).Index
+		File.Text = 文件名数组(mySelectedIndex)
+		TextBox1.Text = ListView1.SelectedItems(0).SubItems(0).Text
+		TextBox2.Text = ListView1.SelectedItems(0).SubItems(1).Text
+		TextBox3.Text = ListView1.SelectedItems(0).SubItems(2).Text
+		' Text box numbers follow screen layout, not column order: TextBox6 holds the year,
+		' TextBox4 the track.
+		TextBox6.Text = ListView1.SelectedItems(0).SubItems(3).Text
+		TextBox4.Text = ListView1.SelectedItems(0).SubItems(4).Text
+		TextBox5.Text = ListView1.SelectedItems(0).SubItems(5).Text
+		TextBox7.Text = ListView1.SelectedItems(0).SubItems(6).Text
+		TextBox8.Text = ListView1.SelectedItems(0).SubItems(7).Text
+		TextBox10.Text = ListView1.SelectedItems(0).SubItems(8).Text
+		TextBox9.Text = ListView1.SelectedItems(0).SubItems(9).Text
+		TextBox11.Text = ListView1.SelectedItems(0).SubItems(10).Text
+	End Sub
+
+	Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
+		Dim m As TagInfo
+		m = New TagInfo()
+		m.标题 = TextBox1.Text
+		m.艺术家 = TextBox2.Text
+		m.专辑 = TextBox3.Text
+		m.音轨 = TextBox4.Text
+		' Duration must be numeric; CType throws on empty or non-numeric text.
+		m.时间 = CType(TextBox5.Text, Integer)
+		m.年代 = TextBox6.Text
+		m.流派 = TextBox7.Text
+		m.表演 = TextBox8.Text
+		m.版权 = TextBox9.Text
+		m.歌词 = TextBox10.Text
+		m.备注 = TextBox11.Text
+		If Save_Tag(File.Text, id3, m) Then
+			Label15.Text = "保存成功！"
+		Else
+			Label15.Text = "保存失败！"
+		End If
+	End Sub
+
+	Private Sub id3v1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles id3v1.CheckedChanged
+		' Unchecking the other button also raises CheckedChanged, so only the checked one sets
+		' id3.
+		If (id3v1.Checked = True) Then id3 = 1
+	End Sub
+
+	Private Sub id3v2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles id3v2.CheckedChanged
+		If (id3v2.Checked = True) Then id3 = 2
+	End Sub
+End Class
