@@ -50,15 +50,16 @@ extern "C" int GetVer() { return TAGLIB_MAJOR_VERSION | (TAGLIB_MINOR_VERSION <<
 extern "C" void Read_Tag(const char *fileName, int id3, TagInfo *info) {
   FileRef f(fileName);
   Tag *t = f.isNull() ? 0 : chosenTag(f, id3, false);
-  PropertyMap p;
-  if (t) p = properties(f, t);
-  info->title = dup(t ? t->title() : String());
-  info->artist = dup(t ? t->artist() : String());
-  info->album = dup(t ? t->album() : String());
-  info->year = dup(t ? number(t->year()) : String());
-  info->track = dup(t ? number(t->track()) : String());
-  info->genre = dup(t ? t->genre() : String());
-  info->comment = dup(t ? t->comment() : String());
+  PropertyMap p = t ? properties(f, t) : PropertyMap();
+  ID3v1::Tag none;  // stands in for a missing tag: every field empty
+  if (!t) t = &none;
+  info->title = dup(t->title());
+  info->artist = dup(t->artist());
+  info->album = dup(t->album());
+  info->year = dup(number(t->year()));
+  info->track = dup(number(t->track()));
+  info->genre = dup(t->genre());
+  info->comment = dup(t->comment());
   char **extras[] = {&info->copyright, &info->performer, &info->lyrics};
   for (int i = 0; i < 3; i++) *extras[i] = dup(p[extraKeys[i]].toString());
   info->length = !f.isNull() && f.audioProperties() ? f.audioProperties()->lengthInSeconds() : 0;
