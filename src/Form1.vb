@@ -73,8 +73,13 @@ Public Class Form1
 		m.艺术家 = TextBox2.Text
 		m.专辑 = TextBox3.Text
 		m.音轨 = TextBox4.Text
-		' Duration must be numeric; CType throws on empty or non-numeric text.
-		m.时间 = CType(TextBox5.Text, Integer)
+		' Duration must be numeric; empty or non-numeric text fails the save.
+		Try
+			m.时间 = CType(TextBox5.Text, Integer)
+		Catch
+			Label15.Text = "保存失败！"
+			Exit Sub
+		End Try
 		m.年代 = TextBox6.Text
 		m.流派 = TextBox7.Text
 		m.表演 = TextBox8.Text

@@ -143,6 +143,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SaveWritesTheBoxesOrReportsFailure()
+        Press("Save")
+        Assert.Equal("保存失败！", Ctl("Label15").Text)
+
         Dim file = Mp3("a.mp3")
         Press("id3v2")
         OpenFiles(file)
