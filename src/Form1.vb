@@ -13,7 +13,7 @@ Public Class Form1
 		' Matches id3v1 being checked by default in the designer.
 		id3 = 1
 	End Sub
-	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open.Click
+	Private Sub Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open.Click
 		Dim op As New OpenFileDialog
 		With op
 			.Filter = "音频文件|*.mp3;*.wma;*.wav;*.ape;*.tta;*.tak;*.wv;*.flac;*.m4a;*.ac3;*.ogg;*.mpc;*.ofr|所以文件|*.*"
