@@ -6,7 +6,7 @@ Public Class Form1
 			ver = GetVer()
 			' Low 16 bits print as the major number and high 16 bits as the minor: 131073
 			' (0x00020001) shows "1.2".
-			Label14.Text = "版本:" & (ver And 65535).ToString() & "." & CInt(ver >> 16).ToString()
+			Label14.Text = "版本:" & (ver And 65535).ToString() & "." & (ver >> 16).ToString()
 		Else
 			Label13.Text = "初始化失败！"
 		End If
