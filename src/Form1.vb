@@ -21,17 +21,17 @@ Public Class Form1
 			.Title = "打开文件"
 			.Multiselect = True
 		End With
-		Dim 变量() As String
+		Dim 选中文件() As String
 		Dim m As TagInfo, j As Integer
 		If op.ShowDialog = Windows.Forms.DialogResult.OK Then
-			变量 = op.FileNames
+			选中文件 = op.FileNames
 			ListView1.Items.Clear()
 			' Row j of ListView1 and 文件名数组(j) name the same file; ListView1_Click relies on this.
-			ReDim 文件名数组(变量.Length - 1)
-			For j = 0 To 变量.Length - 1
-				文件名数组(j) = 变量(j)
+			ReDim 文件名数组(选中文件.Length - 1)
+			For j = 0 To 选中文件.Length - 1
+				文件名数组(j) = 选中文件(j)
 				Item = New ListViewItem
-				Read_Tag(变量(j), id3, m)
+				Read_Tag(选中文件(j), id3, m)
 				Item.Text = m.标题  '标题
 				Item.SubItems.Add(m.艺术家)  '艺术家
 				Item.SubItems.Add(m.专辑)  '专辑
