@@ -22,7 +22,7 @@ Public Class Form1
 			.Multiselect = True
 		End With
 		Dim 选中文件() As String
-		Dim m As TagInfo, j As Integer
+		Dim tagInf As TagInfo, j As Integer
 		If op.ShowDialog = Windows.Forms.DialogResult.OK Then
 			选中文件 = op.FileNames
 			ListView1.Items.Clear()
@@ -31,18 +31,18 @@ Public Class Form1
 			For j = 0 To 选中文件.Length - 1
 				文件名数组(j) = 选中文件(j)
 				Item = New ListViewItem
-				Read_Tag(选中文件(j), id3, m)
-				Item.Text = m.标题  '标题
-				Item.SubItems.Add(m.艺术家)  '艺术家
-				Item.SubItems.Add(m.专辑)  '专辑
-				Item.SubItems.Add(m.年代)  '年代
-				Item.SubItems.Add(m.音轨)  '音轨
-				Item.SubItems.Add(m.时间)  '时间
-				Item.SubItems.Add(m.流派)  '流派
-				Item.SubItems.Add(m.表演)  '表演
-				Item.SubItems.Add(m.歌词)  '歌词
-				Item.SubItems.Add(m.版权)  '版权
-				Item.SubItems.Add(m.备注)  '备注
+				Read_Tag(选中文件(j), id3, tagInf)
+				Item.Text = tagInf.标题  '标题
+				Item.SubItems.Add(tagInf.艺术家)  '艺术家
+				Item.SubItems.Add(tagInf.专辑)  '专辑
+				Item.SubItems.Add(tagInf.年代)  '年代
+				Item.SubItems.Add(tagInf.音轨)  '音轨
+				Item.SubItems.Add(tagInf.时间)  '时间
+				Item.SubItems.Add(tagInf.流派)  '流派
+				Item.SubItems.Add(tagInf.表演)  '表演
+				Item.SubItems.Add(tagInf.歌词)  '歌词
+				Item.SubItems.Add(tagInf.版权)  '版权
+				Item.SubItems.Add(tagInf.备注)  '备注
 				ListView1.Items.Add(Item)
 			Next
 		End If
@@ -67,26 +67,26 @@ Public Class Form1
 	End Sub
 
 	Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
-		Dim m As TagInfo
-		m = New TagInfo()
-		m.标题 = TextBox1.Text
-		m.艺术家 = TextBox2.Text
-		m.专辑 = TextBox3.Text
-		m.音轨 = TextBox4.Text
+		Dim tagInf As TagInfo
+		tagInf = New TagInfo()
+		tagInf.标题 = TextBox1.Text
+		tagInf.艺术家 = TextBox2.Text
+		tagInf.专辑 = TextBox3.Text
+		tagInf.音轨 = TextBox4.Text
 		' Duration must be numeric; empty or non-numeric text fails the save.
 		Try
-			m.时间 = CType(TextBox5.Text, Integer)
+			tagInf.时间 = CType(TextBox5.Text, Integer)
 		Catch
 			Label15.Text = "保存失败！"
 			Exit Sub
 		End Try
-		m.年代 = TextBox6.Text
-		m.流派 = TextBox7.Text
-		m.表演 = TextBox8.Text
-		m.版权 = TextBox9.Text
-		m.歌词 = TextBox10.Text
-		m.备注 = TextBox11.Text
-		If Save_Tag(File.Text, id3, m) Then
+		tagInf.年代 = TextBox6.Text
+		tagInf.流派 = TextBox7.Text
+		tagInf.表演 = TextBox8.Text
+		tagInf.版权 = TextBox9.Text
+		tagInf.歌词 = TextBox10.Text
+		tagInf.备注 = TextBox11.Text
+		If Save_Tag(File.Text, id3, tagInf) Then
 			Label15.Text = "保存成功！"
 		Else
 			Label15.Text = "保存失败！"
